@@ -45,42 +45,42 @@ Private Sub FormInit()
 
         For cntr = 0 To 2
             txtConc(cntr).Enabled = True
-            ' Values with the high bit set are OLE system colours, so unlocked boxes follow the
-            ' Windows colour scheme.
-            txtConc(cntr).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            ' System colours, so unlocked boxes follow the desktop's colour scheme (Mono's FromOle
+            ' reads an OLE system colour as a plain RGB value).
+            txtConc(cntr).BackColor = System.Drawing.SystemColors.Window
         Next
 
         For cntr = 0 To 3
             txtViscosity(cntr).Enabled = True
-            txtViscosity(cntr).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            txtViscosity(cntr).BackColor = System.Drawing.SystemColors.Window
             txtEnergy(cntr).Enabled = True
-            txtEnergy(cntr).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            txtEnergy(cntr).BackColor = System.Drawing.SystemColors.Window
             txtStress(cntr).Enabled = True
-            txtStress(cntr).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            txtStress(cntr).BackColor = System.Drawing.SystemColors.Window
             txtTCC(cntr).Enabled = True
-            txtTCC(cntr).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            txtTCC(cntr).BackColor = System.Drawing.SystemColors.Window
         Next
 
         For cntr = 0 To 4
             txtHTC(cntr).Enabled = True
-            txtHTC(cntr).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            txtHTC(cntr).BackColor = System.Drawing.SystemColors.Window
         Next
 
         For cntr = 0 To 5
             txtPress(cntr).Enabled = True
-            txtPress(cntr).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            txtPress(cntr).BackColor = System.Drawing.SystemColors.Window
             txtPower(cntr).Enabled = True
-            txtPower(cntr).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            txtPower(cntr).BackColor = System.Drawing.SystemColors.Window
         Next
 
         For cntr = 0 To 7
-            lblUName(cntr).ForeColor = System.Drawing.ColorTranslator.FromOle(&H80000012)
+            lblUName(cntr).ForeColor = System.Drawing.SystemColors.ControlText
         Next
 
         ' These index ranges must match the sizes of the control arrays; an index with no control
         ' raises an error.
         For cntr = 36 To 71
-            lblUnit(cntr).ForeColor = System.Drawing.ColorTranslator.FromOle(&H80000012)
+            lblUnit(cntr).ForeColor = System.Drawing.SystemColors.ControlText
         Next
     End If
 End Sub
@@ -376,9 +376,9 @@ Private Sub txtFlowR_KeyPress(ByVal eventSender As System.Object, ByVal eventArg
         qty(0) = 1
         ' 0.00027777778 is 1/3600.
         qty(1) = 0.00027777778
-        qty(2) = 0.00508
-        qty(3) = 0.16933334
-        qty(4) = 0.0070555555
+        qty(2) = 0.007559873
+        qty(3) = 0.2519958
+        qty(4) = 0.01049982
 
         'Do conversion to base unit
         i = CSng(CDbl(txtFlowR(Index).Text) * qty(Index))

@@ -18,6 +18,21 @@ Module modExeStart
             End If
         End If
     End Function
+    Function Upgrade(ByRef ProgName As String, ByRef ProgID As String) As Boolean
+        Dim Password, EMail As String
+        Upgrade = False
+        EMail = InputBox("Enter the e-mail address you registered with:", ProgName)
+        If EMail = "" Then Exit Function
+        Password = InputBox("Enter your password:", ProgName)
+        If Password = "" Then Exit Function
+        If GoodPWD(EMail, ProgID, Password) Then
+            SaveSetting(ProgName, "Startup", "User", EMail)
+            SaveSetting(ProgName, "Startup", "Password", Password)
+            Upgrade = True
+        Else
+            MsgBox("The password is not valid.", MsgBoxStyle.Exclamation, ProgName)
+        End If
+    End Function
     Function GoodPWD(ByRef EMail As String, ByRef ProgID As String, ByRef Password As String) As Boolean
         Dim aChar1, aChar2, aChar3, aChar4, aChar5 As Object
         Dim aChar6 As String
