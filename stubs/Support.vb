@@ -16,7 +16,7 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             Return New Font(CurrentFont, CurrentFont.Style And Not FontStyle.Bold)
         End Function
 
-        Public Function Format(ByVal Expression As Object, Optional ByVal Style As String = "") As String
+        Public Function Format(ByVal Expression As Object, ByVal Style As String) As String
             Return Strings.Format(Expression, Style)
         End Function
 
