@@ -44,6 +44,12 @@ Friend Module FormDriver
             Function(Box) Groups.Any(Function(Group) Box.Name.StartsWith("_txt" & Group & "_"))).ToArray()
     End Function
 
+    ''' <summary>Unregistered: Upgrade is offered and no licensed box takes input.</summary>
+    Sub AssertLocked(ByVal Form As frmConvMain)
+        Assert.True(Form.cmdUpgrd.Visible)
+        Assert.All(LicensedBoxes(Form), Sub(Box) Assert.False(Box.Enabled))
+    End Sub
+
     ''' <summary>
     ''' Runs Action and answers the dialogs it opens: each prompt takes the next answer (Nothing
     ''' presses Cancel), a message box is closed. Returns what opened, in order.

@@ -11,9 +11,8 @@ Public Class StartTests
         Using Form As frmConvMain = ShownForm()
             Assert.Equal("Unit Conversions", Form.Text)
             Assert.NotNull(Form.BackgroundImage)
-            Assert.True(Form.cmdUpgrd.Visible)
             Assert.Equal(36, LicensedBoxes(Form).Length)
-            Assert.All(LicensedBoxes(Form), Sub(Box) Assert.False(Box.Enabled))
+            AssertLocked(Form)
             Assert.True(Form._txtMass_0.Enabled)
         End Using
     End Sub
@@ -36,8 +35,7 @@ Public Class StartTests
         SaveSetting(ExecName, "Startup", "Password", "ABCDEF")
         Try
             Using Form As frmConvMain = ShownForm()
-                Assert.True(Form.cmdUpgrd.Visible)
-                Assert.All(LicensedBoxes(Form), Sub(Box) Assert.False(Box.Enabled))
+                AssertLocked(Form)
             End Using
         Finally
             ForgetRegistration()
@@ -51,8 +49,7 @@ Public Class StartTests
             Dim Opened = AnswerDialogs(AddressOf Form.cmdUpgrd.PerformClick, "someone@example.com", "ABCDEF")
             Assert.Equal({"prompt", "prompt", "message"}, Opened)
             Assert.Null(GetAllSettings(ExecName, "Startup"))
-            Assert.True(Form.cmdUpgrd.Visible)
-            Assert.All(LicensedBoxes(Form), Sub(Box) Assert.False(Box.Enabled))
+            AssertLocked(Form)
 
             Opened = AnswerDialogs(AddressOf Form.cmdUpgrd.PerformClick, New String() {Nothing})
             Assert.Equal({"prompt"}, Opened)
