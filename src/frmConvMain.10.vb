@@ -22,6 +22,7 @@ Partial Friend Class frmConvMain
                 F(0) = 1
                 F(1) = 4.448222!
                 F(2) = 0.00001
+                If Not IsNumeric(txtForce(index).Text) Then Exit Sub
                 'convert the value given
                 F_Value = CSng(CDbl(txtForce(index).Text) * F(index))
                 For cntr = 0 To 2
@@ -65,6 +66,7 @@ Partial Friend Class frmConvMain
                 C(0) = 1
                 C(1) = 16.01846!
                 C(2) = 119.8264!
+                If Not IsNumeric(txtConc(index).Text) Then Exit Sub
                 C_Value = CSng(CDbl(txtConc(index).Text) * C(index)) 'convert the value given
                 For cntr = 0 To 2
                     txtConc(cntr).Font = VB6.FontChangeBold(txtConc(cntr).Font, False)

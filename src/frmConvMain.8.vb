@@ -93,8 +93,8 @@ Private Sub txtMass_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs
     Dim x As Single
 
     If KeyAscii = 13 Then
-        ' An empty box on Enter clears the whole group instead of converting. Text that CDbl
-        ' cannot parse raises an exception, and nothing in this handler catches it.
+        ' An empty box on Enter clears the whole group instead of converting. Text that is not a
+        ' number changes nothing.
         If txtMass(Index).Text = vbNullString Then
             For cntr = 0 To 3
                 txtMass(cntr).Text = vbNullString
@@ -102,6 +102,7 @@ Private Sub txtMass_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs
             Next cntr
             Exit Sub
         End If
+        If Not IsNumeric(txtMass(Index).Text) Then Exit Sub
 
         ' qty(n) is the size of unit n in the unit of box 0. The entry times qty(Index) gives the
         ' base value, and dividing that by qty(n) gives box n. For example, 500 in box 1 gives 0.5
@@ -163,6 +164,7 @@ Private Sub txtLength_KeyPress(ByVal eventSender As System.Object, ByVal eventAr
             Next cntr
             Exit Sub
         End If
+        If Not IsNumeric(txtLength(Index).Text) Then Exit Sub
 
         qty(0) = 1
         qty(1) = 0.01
@@ -212,6 +214,7 @@ Private Sub txtDensity_KeyPress(ByVal eventSender As System.Object, ByVal eventA
             Next cntr
             Exit Sub
         End If
+        If Not IsNumeric(txtDensity(Index).Text) Then Exit Sub
 
         qty(0) = 1
         qty(1) = 0.001
@@ -277,6 +280,7 @@ Private Sub txtTemp_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs
             Next cntr
             Exit Sub
         End If
+        If Not IsNumeric(txtTemp(Index).Text) Then Exit Sub
 
         ' Every entry is first turned into kelvin: box 0 adds 273.15, box 2 uses (v - 32) * 5 / 9
         ' + 273.15, box 3 scales by 5 / 9. For example, 212 in box 2 gives 373.15. CSng keeps this
@@ -320,6 +324,7 @@ Private Sub txtVelocity_KeyPress(ByVal eventSender As System.Object, ByVal event
             Next cntr
             Exit Sub
         End If
+        If Not IsNumeric(txtVelocity(Index).Text) Then Exit Sub
 
         qty(0) = 1
         ' 0.2777778 is 1/3.6.
@@ -372,6 +377,7 @@ Private Sub txtFlowR_KeyPress(ByVal eventSender As System.Object, ByVal eventArg
             Next cntr
             Exit Sub
         End If
+        If Not IsNumeric(txtFlowR(Index).Text) Then Exit Sub
 
         qty(0) = 1
         ' 0.00027777778 is 1/3600.

@@ -16,7 +16,7 @@ Partial Friend Class frmConvMain
 		
 		If KeyAscii = 13 Then ' Carriage return - do conversions
 			
-			' Clears only when the box is exactly empty. A box holding spaces goes on to CDbl.
+			' Clears only when the box is exactly empty. A box holding spaces is not a number.
 			If txtPress(Index).Text = "" Then ' - enter was pressed when no data in textbox
 				For cntr = 0 To 5
 					txtPress(cntr).Text = ""
@@ -28,16 +28,17 @@ Partial Friend Class frmConvMain
 				' Each factor turns one unit of that box into the group's reference unit, the
 				' entry whose factor is 1. The index order must match the order of the boxes in
 				' txtPress.
-				conv(0) = 1 ' mmHg
-				conv(1) = 100 ' in/H2O
+				conv(0) = 1 ' KPa
+				conv(1) = 100 ' Bar
 				conv(2) = 6.8947573 ' PSI
-				conv(3) = 0.1333224 ' KPa
+				conv(3) = 0.1333224 ' Torr
 				conv(4) = 101.325 ' Atmosphere
-				conv(5) = 3.0012 ' in/Hg
+				conv(5) = 3.0012 ' Foot H2O
 				
 				
-				' Converts the entry to the reference unit. CDbl throws on text that is not a
-				' number, before any box is changed. CSng keeps about 7 significant digits, as
+				' Text that is not a number changes no box.
+				If Not IsNumeric(txtPress(Index).Text) Then Exit Sub
+				' Converts the entry to the reference unit. CSng keeps about 7 significant digits, as
 				' many as the display shows. Example: 1 entered in the PSI box (index 2) gives x =
 				' 6.894757.
 				x = CSng(CDbl(txtPress(Index).Text) * conv(Index))
@@ -103,6 +104,7 @@ Partial Friend Class frmConvMain
 				conv(2) = 0.001162222 'kCal / hr - m^2 - C
 				conv(3) = 20.44175 '(1.6645 BTU / hr - ft^2 - F)/(1.6645 W / 1 m^2 - C)
 				conv(4) = 0.005678263 'BTU / sec - ft^2 - F
+				If Not IsNumeric(txtHTC(Index).Text) Then Exit Sub
 				' Same scheme as pressure, with the reference unit at index 0 and five boxes.
 				x = CSng(CDbl(txtHTC(Index).Text) * conv(Index))
 				' ************************
@@ -158,6 +160,7 @@ Partial Friend Class frmConvMain
 				conv(1) = 1 ' kilogram / Meter Second
 				conv(2) = 6894.757 ' pound / feet Second
 				conv(3) = 1.488164 ' kilogram / feet Second
+				If Not IsNumeric(txtViscosity(Index).Text) Then Exit Sub
 				' Here the reference unit is at index 1. With the factor 0.001 at index 0, an
 				' entry of 1000 in box 0 shows as "1.00000" in box 1.
 				x = CSng(CDbl(txtViscosity(Index).Text) * conv(Index))
@@ -215,6 +218,7 @@ Partial Friend Class frmConvMain
 				conv(1) = 4.184 ' Calorie
 				conv(2) = 1.055056 ' BTU
 				conv(3) = 0.001355818 ' Foot Pound
+				If Not IsNumeric(txtEnergy(Index).Text) Then Exit Sub
 				' Example: 1 in box 2 gives x = 1.055056. Box 1 shows 1.055056 / 4.184 =
 				' "0.252164" and box 3 shows 1.055056 / 0.001355818 = "778.170".
 				x = CSng(CDbl(txtEnergy(Index).Text) * conv(Index))
@@ -271,6 +275,7 @@ Partial Friend Class frmConvMain
 				conv(2) = 0.00004788026 ' Dyne / CM * Sec
 				conv(3) = 0.09576052 ' Joule / KG * Sec
 				
+				If Not IsNumeric(txtStress(Index).Text) Then Exit Sub
 				' Example: 1 in box 0 shows 1 / 0.00004788026 = "20885.4" in box 2.
 				x = CSng(CDbl(txtStress(Index).Text) * conv(Index))
 				' ************************
@@ -325,6 +330,7 @@ Partial Friend Class frmConvMain
 				conv(1) = 418.4 ' BTU / feet sec F
 				conv(2) = 0.1162222 ' Kcal / (m-hr-C)
 				conv(3) = 1.730735 '(0.3463 BTU / hr - ft - F)/(0.3463 W / 1m - C)
+				If Not IsNumeric(txtTCC(Index).Text) Then Exit Sub
 				x = CSng(CDbl(txtTCC(Index).Text) * conv(Index))
 				' ************************
 				For cntr = 0 To 3
@@ -369,16 +375,18 @@ Partial Friend Class frmConvMain
 			If txtVol(Index).Text = "" Then ' - enter was pressed when no data in textbox
 				For cntr = 0 To 5
 					txtVol(cntr).Text = ""
+					txtVol(cntr).Font = VB6.FontChangeBold(txtVol(cntr).Font, False)
 				Next cntr
 				
 			Else ' - code below performs conversions
 				
-				conv(0) = 1 ' Centimeter Cubed
-				conv(1) = 0.001 ' Liter
+				conv(0) = 1 ' Liter
+				conv(1) = 0.001 ' Centimeter Cubed
 				conv(2) = 28.31685 ' Foot Cubed
 				conv(3) = 0.01638706 ' Inch Cubed
 				conv(4) = 3.785412 ' U.S. Gallon
 				conv(5) = 158.9873 ' Barrel
+				If Not IsNumeric(txtVol(Index).Text) Then Exit Sub
 				' Example: 1 in box 4 gives x = 3.785412, so box 1 shows 3.785412 / 0.001 =
 				' "3785.41".
 				x = CSng(CDbl(txtVol(Index).Text) * conv(Index))
@@ -436,6 +444,7 @@ Partial Friend Class frmConvMain
 				conv(3) = 0.01758427 ' BTU / Minute
 				conv(4) = 0.00002259697 ' Calorie / Second
 				conv(5) = 0.001162222 ' Calorie / Minute
+				If Not IsNumeric(txtPower(Index).Text) Then Exit Sub
 				' Example: 1 in box 0 shows 1 / 0.00002259697 = "44253.7" in box 4. Any entry
 				' above about 226 in box 0 reaches 10,000,000 there and shows dashes.
 				x = CSng(CDbl(txtPower(Index).Text) * conv(Index))

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
@@ -173,14 +172,23 @@ Public Class ConversionTests
     End Sub
 
     <Fact>
-    Public Sub EmptyBoxClearsGroupAndTextRaises()
+    Public Sub EmptyBoxClearsGroupAndTextIsRefused()
         Using Form As frmConvMain = ShownForm()
             TypeEnter(Form.txtVelocity, 0, "5")
             TypeEnter(Form.txtVelocity, 2, "")
             Assert.All({0, 1, 2, 3, 4}, Sub(Index) Assert.Equal("", Form.txtVelocity(Index).Text))
             Assert.False(Form.txtVelocity(0).Font.Bold)
-            Dim Raised = Assert.Throws(Of TargetInvocationException)(Sub() TypeEnter(Form.txtVelocity, 0, "fast"))
-            Assert.IsType(Of InvalidCastException)(Raised.InnerException)
+            TypeEnter(Form.txtMass, 0, "5")
+            For Each Entry As String In {"fast", "-", "  "}
+                TypeEnter(Form.txtMass, 1, Entry)
+                Assert.Equal("5.00000", Form.txtMass(0).Text)
+                Assert.True(Form.txtMass(0).Font.Bold)
+            Next
+            For Each Group In {Form.txtMass, Form.txtLength, Form.txtDensity, Form.txtTemp,
+                    Form.txtVelocity, Form.txtFlowR, Form.txtVol, Form.txtForce, Form.txtPress, Form.txtHTC,
+                    Form.txtViscosity, Form.txtEnergy, Form.txtStress, Form.txtTCC, Form.txtPower, Form.txtConc}
+                TypeEnter(Group, 0, "fast")
+            Next
         End Using
     End Sub
 
