@@ -3,10 +3,6 @@ Option Explicit On
 Partial Friend Class frmConvMain
 	Inherits System.Windows.Forms.Form
 	Public WithEvents _lblName_0 As System.Windows.Forms.Label
-	''' <summary>
-	''' WithEvents lets Handles clauses bind to this label array; it raises one shared event for its
-	''' member labels, and a handler gets the label's index with GetIndex on the sender.
-	''' </summary>
 	Public WithEvents lblIGConst As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
 	Public WithEvents _lblIGConst_5 As System.Windows.Forms.Label
 	Public WithEvents _lblIGConst_4 As System.Windows.Forms.Label

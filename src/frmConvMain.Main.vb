@@ -3,10 +3,6 @@ Option Explicit On
 Partial Friend Class frmConvMain
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Windows Forms needs a single-threaded apartment for clipboard, drag-and-drop and common
-    ''' dialogs, so Main must keep this attribute.
-    ''' </summary>
     <System.STAThread()> _
     Public Shared Sub Main()
         ' Because this form's type declares the entry point, the instance created here becomes the
@@ -43,10 +39,6 @@ Partial Friend Class frmConvMain
 
 #End Region
 
-    ''' <summary>
-    ''' Managed components are released only on an explicit Dispose, not on the finalizer path,
-    ''' where they may already be collected. MyBase.Dispose runs in both cases.
-    ''' </summary>
     Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
         If Disposing Then
             If Not components Is Nothing Then

@@ -2,12 +2,6 @@ Option Strict Off
 Option Explicit On
 Partial Friend Class frmConvMain
 	Inherits System.Windows.Forms.Form
-	''' <summary>
-	''' Each unit label has its own WithEvents field, so a Handles clause naming one of these fields
-	''' follows whatever label the field holds. Assigning a different label to the field moves those
-	''' handlers to it. The numeric suffix is only part of the name, and the order of these
-	''' declarations has no effect at run time.
-	''' </summary>
 	Public WithEvents _lblUnit_71 As System.Windows.Forms.Label
 	Public WithEvents _lblUnit_70 As System.Windows.Forms.Label
 	Public WithEvents _lblUnit_69 As System.Windows.Forms.Label
@@ -80,17 +74,7 @@ Partial Friend Class frmConvMain
 	Public WithEvents _lblUnit_2 As System.Windows.Forms.Label
 	Public WithEvents _lblUnit_1 As System.Windows.Forms.Label
 	Public WithEvents _lblUnit_0 As System.Windows.Forms.Label
-	''' <summary>
-	''' LabelArray, from the VB6 compatibility library, looks up labels by an integer index set for
-	''' each label, so code can reach a name label by number instead of by field. Which labels it
-	''' holds, and at what index, depends on how labels are registered with it, not on these
-	''' declarations.
-	''' </summary>
 	Public WithEvents lblName As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
-	''' <summary>
-	''' The number in each of these field names does not by itself give the label an index in
-	''' lblName; only registration with the array does.
-	''' </summary>
 	Public WithEvents _lblName_7 As System.Windows.Forms.Label
 	Public WithEvents _lblName_6 As System.Windows.Forms.Label
 	Public WithEvents _lblName_5 As System.Windows.Forms.Label
