@@ -88,9 +88,9 @@ End Sub
 Private Sub txtMass_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtMass.KeyPress
     Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
     Dim Index As Short = txtMass.GetIndex(eventSender)
-    Dim qty(3) As Single
-    Dim i As Single
+    Dim conv(3) As Single
     Dim x As Single
+    Dim n As Single
 
     If KeyAscii = 13 Then
         ' An empty box on Enter clears the whole group instead of converting. Text that is not a
@@ -104,36 +104,36 @@ Private Sub txtMass_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs
         End If
         If Not IsNumeric(txtMass(Index).Text) Then Exit Sub
 
-        ' qty(n) is the size of unit n in the unit of box 0. The entry times qty(Index) gives the
-        ' base value, and dividing that by qty(n) gives box n. For example, 500 in box 1 gives 0.5
+        ' conv(k) is the size of unit k in the unit of box 0. The entry times conv(Index) gives the
+        ' base value x, and dividing that by conv(k) gives box k. For example, 500 in box 1 gives 0.5
         ' in box 0.
-        qty(0) = 1
-        qty(1) = 0.001
-        qty(2) = 0.4535924
-        qty(3) = 0.02834952
+        conv(0) = 1
+        conv(1) = 0.001
+        conv(2) = 0.4535924
+        conv(3) = 0.02834952
 
         'Do conversion to base unit
-        i = CDbl(txtMass(Index).Text) * qty(Index)
+        x = CDbl(txtMass(Index).Text) * conv(Index)
 
         'Convert from base to new unit
         For cntr = 0 To 3
             txtMass(cntr).Font = VB6.FontChangeBold(txtMass(cntr).Font, False)
-            x = i / qty(cntr)
+            n = x / conv(cntr)
             ' Zero and negative results fall below 0.000001, so a negative entry shows dashes in
             ' every box, the typed one included.
-            If (x >= 10000000) Or (x < 0.000001) Then
+            If (n >= 10000000) Or (n < 0.000001) Then
                 txtMass(cntr).Text = "------"
             Else
-                ' Each later test overrides the earlier one, so decimals grow as x shrinks and
+                ' Each later test overrides the earlier one, so decimals grow as n shrinks and
                 ' about seven significant digits are kept. For example, 1234.5 shows as 1234.50
                 ' and 0.25 as 0.250000.
-                txtMass(cntr).Text = Format(x, "0")
-                If x < 100000 Then txtMass(cntr).Text = Format(x, "0.0")
-                If x < 10000 Then txtMass(cntr).Text = Format(x, "0.00")
-                If x < 1000 Then txtMass(cntr).Text = Format(x, "0.000")
-                If x < 100 Then txtMass(cntr).Text = Format(x, "0.0000")
-                If x < 10 Then txtMass(cntr).Text = Format(x, "0.00000")
-                If x < 1 Then txtMass(cntr).Text = Format(x, "0.000000")
+                txtMass(cntr).Text = Format(n, "0")
+                If n < 100000 Then txtMass(cntr).Text = Format(n, "0.0")
+                If n < 10000 Then txtMass(cntr).Text = Format(n, "0.00")
+                If n < 1000 Then txtMass(cntr).Text = Format(n, "0.000")
+                If n < 100 Then txtMass(cntr).Text = Format(n, "0.0000")
+                If n < 10 Then txtMass(cntr).Text = Format(n, "0.00000")
+                If n < 1 Then txtMass(cntr).Text = Format(n, "0.000000")
             End If
         Next cntr
 
@@ -152,9 +152,9 @@ End Sub
 Private Sub txtLength_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtLength.KeyPress
     Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
     Dim Index As Short = txtLength.GetIndex(eventSender)
-    Dim qty(3) As Single
-    Dim i As Single
+    Dim conv(3) As Single
     Dim x As Single
+    Dim n As Single
 
     If KeyAscii = 13 Then
         If txtLength(Index).Text = vbNullString Then
@@ -166,28 +166,28 @@ Private Sub txtLength_KeyPress(ByVal eventSender As System.Object, ByVal eventAr
         End If
         If Not IsNumeric(txtLength(Index).Text) Then Exit Sub
 
-        qty(0) = 1
-        qty(1) = 0.01
-        qty(2) = 0.304801
-        qty(3) = 0.0254001
+        conv(0) = 1
+        conv(1) = 0.01
+        conv(2) = 0.304801
+        conv(3) = 0.0254001
 
         'Do conversion to base unit
-        i = CDbl(txtLength(Index).Text) * qty(Index)
+        x = CDbl(txtLength(Index).Text) * conv(Index)
 
         'Convert from base to new unit
         For cntr = 0 To 3
             txtLength(cntr).Font = VB6.FontChangeBold(txtLength(cntr).Font, False)
-            x = i / qty(cntr)
-            If (x >= 10000000) Or (x < 0.000001) Then
+            n = x / conv(cntr)
+            If (n >= 10000000) Or (n < 0.000001) Then
                 txtLength(cntr).Text = "------"
             Else
-                txtLength(cntr).Text = Format(x, "0")
-                If x < 100000 Then txtLength(cntr).Text = Format(x, "0.0")
-                If x < 10000 Then txtLength(cntr).Text = Format(x, "0.00")
-                If x < 1000 Then txtLength(cntr).Text = Format(x, "0.000")
-                If x < 100 Then txtLength(cntr).Text = Format(x, "0.0000")
-                If x < 10 Then txtLength(cntr).Text = Format(x, "0.00000")
-                If x < 1 Then txtLength(cntr).Text = Format(x, "0.000000")
+                txtLength(cntr).Text = Format(n, "0")
+                If n < 100000 Then txtLength(cntr).Text = Format(n, "0.0")
+                If n < 10000 Then txtLength(cntr).Text = Format(n, "0.00")
+                If n < 1000 Then txtLength(cntr).Text = Format(n, "0.000")
+                If n < 100 Then txtLength(cntr).Text = Format(n, "0.0000")
+                If n < 10 Then txtLength(cntr).Text = Format(n, "0.00000")
+                If n < 1 Then txtLength(cntr).Text = Format(n, "0.000000")
             End If
         Next cntr
 
@@ -202,9 +202,9 @@ End Sub
 Private Sub txtDensity_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtDensity.KeyPress
     Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
     Dim Index As Short = txtDensity.GetIndex(eventSender)
-    Dim qty(4) As Single
-    Dim i As Double
-    Dim x As Single
+    Dim conv(4) As Single
+    Dim x As Double
+    Dim n As Single
 
     If KeyAscii = 13 Then
         If txtDensity(Index).Text = vbNullString Then
@@ -216,33 +216,33 @@ Private Sub txtDensity_KeyPress(ByVal eventSender As System.Object, ByVal eventA
         End If
         If Not IsNumeric(txtDensity(Index).Text) Then Exit Sub
 
-        qty(0) = 1
-        qty(1) = 0.001
-        qty(2) = 0.01601846
+        conv(0) = 1
+        conv(1) = 0.001
+        conv(2) = 0.01601846
         ' With no factor for index 4, the loop below covers boxes 0 to 3 only and the API box is
         ' filled separately after it.
-        qty(3) = 0.1198264
+        conv(3) = 0.1198264
 
         'Do conversion to base unit
-        i = CSng(CDbl(txtDensity(Index).Text) * qty(Index))
-        ' The API box has no factor: qty(4) stays zero, so the product above is 0 and this line
+        x = CSng(CDbl(txtDensity(Index).Text) * conv(Index))
+        ' The API box has no factor: conv(4) stays zero, so the product above is 0 and this line
         ' replaces it with specific gravity from 141.5 / (API + 131.5), e.g. API 10 gives 1.0.
-        If Index = 4 Then i = 141.5 / (CSng(txtDensity(4).Text) + 131.5)
+        If Index = 4 Then x = 141.5 / (CSng(txtDensity(4).Text) + 131.5)
 
         'Convert from base to new unit
         For cntr = 0 To 3
             txtDensity(cntr).Font = VB6.FontChangeBold(txtDensity(cntr).Font, False)
-            x = i / qty(cntr)
-            If (x >= 10000000) Or (x < 0.000001) Then
+            n = x / conv(cntr)
+            If (n >= 10000000) Or (n < 0.000001) Then
                 txtDensity(cntr).Text = "------"
             Else
-                txtDensity(cntr).Text = Format(x, "0")
-                If x < 100000 Then txtDensity(cntr).Text = Format(x, "0.0")
-                If x < 10000 Then txtDensity(cntr).Text = Format(x, "0.00")
-                If x < 1000 Then txtDensity(cntr).Text = Format(x, "0.000")
-                If x < 100 Then txtDensity(cntr).Text = Format(x, "0.0000")
-                If x < 10 Then txtDensity(cntr).Text = Format(x, "0.00000")
-                If x < 1 Then txtDensity(cntr).Text = Format(x, "0.000000")
+                txtDensity(cntr).Text = Format(n, "0")
+                If n < 100000 Then txtDensity(cntr).Text = Format(n, "0.0")
+                If n < 10000 Then txtDensity(cntr).Text = Format(n, "0.00")
+                If n < 1000 Then txtDensity(cntr).Text = Format(n, "0.000")
+                If n < 100 Then txtDensity(cntr).Text = Format(n, "0.0000")
+                If n < 10 Then txtDensity(cntr).Text = Format(n, "0.00000")
+                If n < 1 Then txtDensity(cntr).Text = Format(n, "0.000000")
             End If
         Next cntr
 
@@ -251,10 +251,10 @@ Private Sub txtDensity_KeyPress(ByVal eventSender As System.Object, ByVal eventA
         txtDensity(4).Font = VB6.FontChangeBold(txtDensity(4).Font, False)
 
         ' The base value is treated as specific gravity here. The API box is filled only for
-        ' 0.61123 < i <= 1, roughly API 100 down to API 10. An API entry below 10 gives i above 1,
+        ' 0.61123 < x <= 1, roughly API 100 down to API 10. An API entry below 10 gives x above 1,
         ' so even the typed box is replaced by dashes.
-        If (i > 0.61123) And (i <= 1) Then
-            txtDensity(4).Text = Format(141.5 / i - 131.5, "0.0")
+        If (x > 0.61123) And (x <= 1) Then
+            txtDensity(4).Text = Format(141.5 / x - 131.5, "0.0")
         Else
             txtDensity(4).Text = "-----"
         End If
@@ -312,9 +312,9 @@ End Sub
 Private Sub txtVelocity_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtVelocity.KeyPress
     Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
     Dim Index As Short = txtVelocity.GetIndex(eventSender)
-    Dim qty(4) As Single
-    Dim i As Single
+    Dim conv(4) As Single
     Dim x As Single
+    Dim n As Single
 
     If KeyAscii = 13 Then
         If txtVelocity(Index).Text = vbNullString Then
@@ -326,30 +326,30 @@ Private Sub txtVelocity_KeyPress(ByVal eventSender As System.Object, ByVal event
         End If
         If Not IsNumeric(txtVelocity(Index).Text) Then Exit Sub
 
-        qty(0) = 1
+        conv(0) = 1
         ' 0.2777778 is 1/3.6.
-        qty(1) = 0.2777778
-        qty(2) = 0.3048
-        qty(3) = 0.00508
-        qty(4) = 0.44704
+        conv(1) = 0.2777778
+        conv(2) = 0.3048
+        conv(3) = 0.00508
+        conv(4) = 0.44704
 
         'Do conversion to base unit
-        i = CDbl(txtVelocity(Index).Text) * qty(Index)
+        x = CDbl(txtVelocity(Index).Text) * conv(Index)
 
         'Convert from base to new unit
         For cntr = 0 To 4
             txtVelocity(cntr).Font = VB6.FontChangeBold(txtVelocity(cntr).Font, False)
-            x = i / qty(cntr)
-            If (x >= 10000000) Or (x < 0.000001) Then
+            n = x / conv(cntr)
+            If (n >= 10000000) Or (n < 0.000001) Then
                 txtVelocity(cntr).Text = "------"
             Else
-                txtVelocity(cntr).Text = Format(x, "0")
-                If x < 100000 Then txtVelocity(cntr).Text = Format(x, "0.0")
-                If x < 10000 Then txtVelocity(cntr).Text = Format(x, "0.00")
-                If x < 1000 Then txtVelocity(cntr).Text = Format(x, "0.000")
-                If x < 100 Then txtVelocity(cntr).Text = Format(x, "0.0000")
-                If x < 10 Then txtVelocity(cntr).Text = Format(x, "0.00000")
-                If x < 1 Then txtVelocity(cntr).Text = Format(x, "0.000000")
+                txtVelocity(cntr).Text = Format(n, "0")
+                If n < 100000 Then txtVelocity(cntr).Text = Format(n, "0.0")
+                If n < 10000 Then txtVelocity(cntr).Text = Format(n, "0.00")
+                If n < 1000 Then txtVelocity(cntr).Text = Format(n, "0.000")
+                If n < 100 Then txtVelocity(cntr).Text = Format(n, "0.0000")
+                If n < 10 Then txtVelocity(cntr).Text = Format(n, "0.00000")
+                If n < 1 Then txtVelocity(cntr).Text = Format(n, "0.000000")
             End If
         Next cntr
 
@@ -364,10 +364,10 @@ End Sub
 Private Sub txtFlowR_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtFlowR.KeyPress
     Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
     Dim Index As Short = txtFlowR.GetIndex(eventSender)
-    Dim qty(4) As Single
-    ' i is Double, but the CSng on the base value limits it to single precision.
-    Dim i As Double
-    Dim x As Single
+    Dim conv(4) As Single
+    ' x is Double, but the CSng on the base value limits it to single precision.
+    Dim x As Double
+    Dim n As Single
 
     If KeyAscii = 13 Then
         If txtFlowR(Index).Text = vbNullString Then
@@ -379,30 +379,30 @@ Private Sub txtFlowR_KeyPress(ByVal eventSender As System.Object, ByVal eventArg
         End If
         If Not IsNumeric(txtFlowR(Index).Text) Then Exit Sub
 
-        qty(0) = 1
+        conv(0) = 1
         ' 0.00027777778 is 1/3600.
-        qty(1) = 0.00027777778
-        qty(2) = 0.007559873
-        qty(3) = 0.2519958
-        qty(4) = 0.01049982
+        conv(1) = 0.00027777778
+        conv(2) = 0.007559873
+        conv(3) = 0.2519958
+        conv(4) = 0.01049982
 
         'Do conversion to base unit
-        i = CSng(CDbl(txtFlowR(Index).Text) * qty(Index))
+        x = CSng(CDbl(txtFlowR(Index).Text) * conv(Index))
 
         'Convert from base to new unit
         For cntr = 0 To 4
             txtFlowR(cntr).Font = VB6.FontChangeBold(txtFlowR(cntr).Font, False)
-            x = i / qty(cntr)
-            If (x >= 10000000) Or (x < 0.000001) Then
+            n = x / conv(cntr)
+            If (n >= 10000000) Or (n < 0.000001) Then
                 txtFlowR(cntr).Text = "------"
             Else
-                txtFlowR(cntr).Text = Format(x, "0")
-                If x < 100000 Then txtFlowR(cntr).Text = Format(x, "0.0")
-                If x < 10000 Then txtFlowR(cntr).Text = Format(x, "0.00")
-                If x < 1000 Then txtFlowR(cntr).Text = Format(x, "0.000")
-                If x < 100 Then txtFlowR(cntr).Text = Format(x, "0.0000")
-                If x < 10 Then txtFlowR(cntr).Text = Format(x, "0.00000")
-                If x < 1 Then txtFlowR(cntr).Text = Format(x, "0.000000")
+                txtFlowR(cntr).Text = Format(n, "0")
+                If n < 100000 Then txtFlowR(cntr).Text = Format(n, "0.0")
+                If n < 10000 Then txtFlowR(cntr).Text = Format(n, "0.00")
+                If n < 1000 Then txtFlowR(cntr).Text = Format(n, "0.000")
+                If n < 100 Then txtFlowR(cntr).Text = Format(n, "0.0000")
+                If n < 10 Then txtFlowR(cntr).Text = Format(n, "0.00000")
+                If n < 1 Then txtFlowR(cntr).Text = Format(n, "0.000000")
             End If
         Next cntr
 
